@@ -1,0 +1,39 @@
+Namespace My
+
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        Public Shared ReadOnly Property [Default]() As MySettings = CType(Synchronized(New MySettings()), MySettings)
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("Dark")>
+        Public Property Theme() As String
+            Get
+                Return CType(Me("Theme"), String)
+            End Get
+            Set(value As String)
+                Me("Theme") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("En")>
+        Public Property Language() As String
+            Get
+                Return CType(Me("Language"), String)
+            End Get
+            Set(value As String)
+                Me("Language") = value
+            End Set
+        End Property
+    End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.FalconDictionary.My.MySettings
+            Get
+                Return Global.FalconDictionary.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
