@@ -8,7 +8,7 @@ Public Class About
         Try
             ' The TextBox only splits the downloaded text into Lines.
             Dim T As New TextBox
-            Dim values As String = (New WebClient()).DownloadString("https://dictionary-updates.example/version.html")
+            Dim values As String = (New WebClient()).DownloadString(My.Settings.UpdateUrl)
             T.Text = values
             ' Count is characters, not lines; any failure after the download, such as a page with
             ' no second line, also ends in the catch below.
@@ -49,7 +49,7 @@ Public Class About
                 M.[To].Add("feedback@mail.example")
                 M.From = New MailAddress("feedback@mail.example")
                 M.Body = BodyTxt.Text
-                Dim smtp As New SmtpClient("smtp.live.com")
+                Dim smtp As New SmtpClient(My.Settings.SmtpHost)
                 smtp.EnableSsl = True
                 smtp.Credentials = New NetworkCredential("feedback@mail.example", "<SMTP_PASSWORD>")
                 ' With EnableSsl on port 587, SmtpClient starts TLS after connecting.

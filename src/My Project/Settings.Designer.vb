@@ -26,6 +26,21 @@ Namespace My
                 Me("Language") = value
             End Set
         End Property
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("https://dictionary-updates.example/version.html")>
+        Public ReadOnly Property UpdateUrl() As String
+            Get
+                Return CType(Me("UpdateUrl"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("smtp.live.com")>
+        Public ReadOnly Property SmtpHost() As String
+            Get
+                Return CType(Me("SmtpHost"), String)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
