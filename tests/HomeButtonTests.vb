@@ -57,6 +57,7 @@ Public Class HomeButtonTests
         H.SaveDialog.FileName = Target
         Answering(Sub(Dialog) Dialog.AcceptButton.PerformClick(), Sub() Click(H.SaveAsTxtBtn))
         Assert.Equal({"cat", "dog"}, File.ReadAllLines(Target))
+        File.Delete(Target)
     End Sub
 
     <Fact>

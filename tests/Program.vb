@@ -11,7 +11,7 @@ Module Program
     End Function
 
     Function SelectedEnglish(H As FalconDictionary.Home) As String
-        Return H.DGV.Rows(H.DGV.SelectedCells(0).RowIndex).Cells(0).Value
+        Return H.DGV.SelectedCells(0).OwningRow.Cells(0).Value
     End Function
 
     ''' <summary>Clicks a link as the mouse does.</summary>

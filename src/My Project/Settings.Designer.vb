@@ -26,6 +26,7 @@ Namespace My
                 Me("Language") = value
             End Set
         End Property
+
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("https://dictionary-updates.example/version.html")>
         Public ReadOnly Property UpdateUrl() As String
