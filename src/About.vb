@@ -13,11 +13,11 @@ Public Class About
             ' Count is characters, not lines; any failure after the download, such as a page with
             ' no second line, also ends in the catch below.
             If T.Text.Count > 1 Then
-                ' The second line of the page holds the latest version and is compared as text,
-                ' not as a number, to this build's "2".
+                ' The second line of the page holds the latest version; a number above this
+                ' build's 2 offers the new one.
                 If T.Lines(1) = "2" Then
                     MessageBox.Show("Falcon Dictionary Is Up To Date", "Falcon Dictionary", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                ElseIf T.Lines(1) > "2" Then
+                ElseIf Val(T.Lines(1)) > 2 Then
                     If MessageBox.Show("New Version Is Available" & vbCrLf & "Go To Falcon Dictionary Site To Download New Version", "New Version Is Available", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                         Process.Start("https://dictionary-site.example")
                     End If
@@ -44,17 +44,19 @@ Public Class About
         ' Subject and body each need at least two characters.
         If SubjectTxt.Text.Count > 1 And BodyTxt.Text.Count > 1 Then
             Try
-                Dim M As New MailMessage()
-                M.Subject = SubjectTxt.Text
-                M.[To].Add("feedback@mail.example")
-                M.From = New MailAddress("feedback@mail.example")
-                M.Body = BodyTxt.Text
-                Dim smtp As New SmtpClient(My.Settings.SmtpHost)
-                smtp.EnableSsl = True
-                smtp.Credentials = New NetworkCredential("feedback@mail.example", "<SMTP_PASSWORD>")
-                ' With EnableSsl on port 587, SmtpClient starts TLS after connecting.
-                smtp.Port = 587
-                smtp.Send(M)
+                Using M As New MailMessage()
+                    M.Subject = SubjectTxt.Text
+                    M.[To].Add("feedback@mail.example")
+                    M.From = New MailAddress("feedback@mail.example")
+                    M.Body = BodyTxt.Text
+                    Using smtp As New SmtpClient(My.Settings.SmtpHost)
+                        smtp.EnableSsl = True
+                        smtp.Credentials = New NetworkCredential("feedback@mail.example", My.Settings.SmtpPassword)
+                        ' With EnableSsl on port 587, SmtpClient starts TLS after connecting.
+                        smtp.Port = 587
+                        smtp.Send(M)
+                    End Using
+                End Using
                 MsgBox("Thanks," & vbNewLine & "Message has been sent with sucess :)")
             Catch ex As Exception
                 MsgBox(ex.Message)

@@ -44,8 +44,9 @@ Public Class Database
     Public Sub Search(ByVal Word As String)
         ' Any other Language leaves the previous filter in place and searches column 0.
         Dim lop As Integer
-        ' Doubling single quotes keeps the word inside the quoted filter literal.
-        Dim FilterWord As String = Replace(Word, "'", "''")
+        ' Doubling single quotes keeps the word inside the quoted filter literal; brackets and
+        ' wildcards are put in brackets so that Like takes them as plain characters.
+        Dim FilterWord As String = Replace(Text.RegularExpressions.Regex.Replace(Word, "[\[\]*%]", "[$0]"), "'", "''")
         If My.Settings.Language = "En" Then
             DT.DefaultView.RowFilter = "English Like '%" & FilterWord & "%'"
             lop = 0

@@ -1,7 +1,9 @@
 Public Class FavouriteList
     Public Sub GetFavouriteList()
         Dim FavouriteListTB As New TextBox
-        FavouriteListTB.Text = CStr(My.Computer.Registry.CurrentUser.CreateSubKey("Falcon Dictionary").GetValue("FavouriteList"))
+        Using Key = My.Computer.Registry.CurrentUser.CreateSubKey("Falcon Dictionary")
+            FavouriteListTB.Text = CStr(Key.GetValue("FavouriteList"))
+        End Using
         Dim lines = FavouriteListTB.Text.Split("|"c)
         For Each num In lines
             Home.FL.Items.Add(num)
@@ -17,7 +19,9 @@ Public Class FavouriteList
             ' A word containing | comes back as two items.
             FavouriteListTB.AppendText(Home.FL.Items(i) & "|")
         Next
-        My.Computer.Registry.CurrentUser.CreateSubKey("Falcon Dictionary").SetValue("FavouriteList", FavouriteListTB.Text)
+        Using Key = My.Computer.Registry.CurrentUser.CreateSubKey("Falcon Dictionary")
+            Key.SetValue("FavouriteList", FavouriteListTB.Text)
+        End Using
     End Sub
 
     Public Sub AddtoFavouriteList(ByVal TB As String)

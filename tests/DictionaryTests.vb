@@ -55,6 +55,10 @@ Public Class DictionaryTests
         Dim H = ShownHome()
         H.SearchTxt.Text = "zzz"
         Assert.Equal(1, H.DGV.RowCount)
+        For Each Word In {"c[a", "c*a"}
+            H.SearchTxt.Text = Word
+            Assert.Equal(1, H.DGV.RowCount)
+        Next
         H.ClearBtn.PerformClick()
         Assert.Equal("", H.SearchTxt.Text)
         Assert.Equal(21, H.DGV.RowCount)

@@ -5,9 +5,13 @@ Imports Microsoft.Win32
 ''' <summary>Each test starts from a fresh Home and leaves the saved favourite list as it found it.</summary>
 Public Class HomeButtonTests
     Implements IDisposable
-    Private ReadOnly Key As RegistryKey = Registry.CurrentUser.CreateSubKey("Falcon Dictionary")
     Private ReadOnly Saved As Object = Key.GetValue("FavouriteList")
     Private ReadOnly H As FalconDictionary.Home = ShownHome()
+
+    ''' <summary>Opened anew at each use: under Mono, a closed key leaves other open keys on its path stale.</summary>
+    Private Function Key() As RegistryKey
+        Return Registry.CurrentUser.CreateSubKey("Falcon Dictionary")
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Saved Is Nothing Then Key.DeleteValue("FavouriteList", False) Else Key.SetValue("FavouriteList", Saved)

@@ -42,6 +42,14 @@ Namespace My
                 Return CType(Me("SmtpHost"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("")>
+        Public ReadOnly Property SmtpPassword() As String
+            Get
+                Return CType(Me("SmtpPassword"), String)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
