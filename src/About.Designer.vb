@@ -29,7 +29,7 @@ Partial Class About
         Me.FalconSiteBtn = New FalconDictionary.ThirteenButton()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
-        Me.ThirteenButton1 = New FalconDictionary.ThirteenButton()
+        Me.SendBtn = New FalconDictionary.ThirteenButton()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.BodyTxt = New FalconDictionary.ThirteenTextBox()
         Me.SubjectTxt = New FalconDictionary.ThirteenTextBox()
@@ -126,7 +126,7 @@ Partial Class About
         'TabPage2
         '
         Me.TabPage2.BackColor = System.Drawing.Color.FromArgb(CType(CType(35, Byte), Integer), CType(CType(35, Byte), Integer), CType(CType(35, Byte), Integer))
-        Me.TabPage2.Controls.Add(Me.ThirteenButton1)
+        Me.TabPage2.Controls.Add(Me.SendBtn)
         Me.TabPage2.Controls.Add(Me.Label1)
         Me.TabPage2.Controls.Add(Me.BodyTxt)
         Me.TabPage2.Controls.Add(Me.SubjectTxt)
@@ -138,20 +138,20 @@ Partial Class About
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "Feedback"
         '
-        'ThirteenButton1
+        'SendBtn
         '
-        Me.ThirteenButton1.AccentColor = System.Drawing.Color.DodgerBlue
-        Me.ThirteenButton1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ThirteenButton1.BackColor = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer))
-        Me.ThirteenButton1.ColorScheme = FalconDictionary.ThirteenButton.ColorSchemes.Dark
-        Me.ThirteenButton1.Font = New System.Drawing.Font("Tahoma", 9.75!)
-        Me.ThirteenButton1.ForeColor = System.Drawing.Color.White
-        Me.ThirteenButton1.Location = New System.Drawing.Point(275, 115)
-        Me.ThirteenButton1.Name = "ThirteenButton1"
-        Me.ThirteenButton1.Size = New System.Drawing.Size(99, 23)
-        Me.ThirteenButton1.TabIndex = 10
-        Me.ThirteenButton1.Text = "Send"
-        Me.ThirteenButton1.UseVisualStyleBackColor = False
+        Me.SendBtn.AccentColor = System.Drawing.Color.DodgerBlue
+        Me.SendBtn.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.SendBtn.BackColor = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer))
+        Me.SendBtn.ColorScheme = FalconDictionary.ThirteenButton.ColorSchemes.Dark
+        Me.SendBtn.Font = New System.Drawing.Font("Tahoma", 9.75!)
+        Me.SendBtn.ForeColor = System.Drawing.Color.White
+        Me.SendBtn.Location = New System.Drawing.Point(275, 115)
+        Me.SendBtn.Name = "SendBtn"
+        Me.SendBtn.Size = New System.Drawing.Size(99, 23)
+        Me.SendBtn.TabIndex = 10
+        Me.SendBtn.Text = "Send"
+        Me.SendBtn.UseVisualStyleBackColor = False
         '
         'Label1
         '
@@ -264,7 +264,7 @@ Partial Class About
     Friend WithEvents Label1 As Label
     Friend WithEvents BodyTxt As ThirteenTextBox
     Friend WithEvents SubjectTxt As ThirteenTextBox
-    Friend WithEvents ThirteenButton1 As ThirteenButton
+    Friend WithEvents SendBtn As ThirteenButton
     Friend WithEvents TC As ThirteenTabControl
     Friend WithEvents TabPage1 As TabPage
     Friend WithEvents TabPage2 As TabPage

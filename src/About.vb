@@ -40,7 +40,7 @@ Public Class About
         ThemeChanger.GO()
     End Sub
 
-    Private Sub ThirteenButton1_Click(sender As Object, e As EventArgs) Handles ThirteenButton1.Click
+    Private Sub SendBtn_Click(sender As Object, e As EventArgs) Handles SendBtn.Click
         ' Subject and body each need at least two characters.
         If SubjectTxt.Text.Count > 1 And BodyTxt.Text.Count > 1 Then
             Try

@@ -86,7 +86,7 @@ Public Class ThemeChanger
         About.Label1.ForeColor = Color.White
         About.Label2.ForeColor = Color.White
 
-        About.ThirteenButton1.ColorScheme = ThirteenButton.ColorSchemes.Dark
+        About.SendBtn.ColorScheme = ThirteenButton.ColorSchemes.Dark
 
         About.TC.ColorScheme = ThirteenTabControl.ColorSchemes.Dark
         About.SubjectTxt.ColorScheme = ThirteenTextBox.ColorSchemes.Dark
@@ -144,7 +144,7 @@ Public Class ThemeChanger
         About.Label1.ForeColor = Color.Black
         About.Label2.ForeColor = Color.Black
 
-        About.ThirteenButton1.ColorScheme = ThirteenButton.ColorSchemes.Light
+        About.SendBtn.ColorScheme = ThirteenButton.ColorSchemes.Light
 
         About.TC.ColorScheme = ThirteenTabControl.ColorSchemes.Light
         About.SubjectTxt.ColorScheme = ThirteenTextBox.ColorSchemes.Light

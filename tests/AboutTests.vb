@@ -51,10 +51,10 @@ Public Class AboutTests
         MySettings.Default("SmtpHost") = "localhost"
         About.TC.SelectedIndex = 1
         About.BodyTxt.Text = "The word tree is missing its Arabic."
-        Assert.Equal("Please Fill All TextBoxes", MessageAfter(About.ThirteenButton1))
+        Assert.Equal("Please Fill All TextBoxes", MessageAfter(About.SendBtn))
         Assert.Empty(Directory.GetFiles(Mail, "*.eml"))
         About.SubjectTxt.Text = "Missing word"
-        Assert.StartsWith("Thanks", MessageAfter(About.ThirteenButton1))
+        Assert.StartsWith("Thanks", MessageAfter(About.SendBtn))
         Dim Message = File.ReadAllText(Directory.GetFiles(Mail, "*.eml").Single())
         Assert.Contains("Subject: Missing word", Message)
         Assert.Contains("The word tree is missing its Arabic.", Message)
