@@ -8,8 +8,7 @@ Public Class About
         Try
             ' The TextBox only splits the downloaded text into Lines.
             Dim T As New TextBox
-            Dim values As String = (New WebClient()).DownloadString(My.Settings.UpdateUrl)
-            T.Text = values
+            T.Text = New WebClient().DownloadString(My.Settings.UpdateUrl)
             ' Count is characters, not lines; any failure after the download, such as a page with
             ' no second line, also ends in the catch below.
             If T.Text.Count > 1 Then

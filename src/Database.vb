@@ -3,23 +3,23 @@ Public Class Database
     Dim En, Ku, Ar, Define As New ListBox
     Public Sub GetData()
         Dim EnTB As New TextBox : EnTB.Text = My.Resources.English
-        For Each num In EnTB.Lines
-            En.Items.Add(num)
+        For Each Line In EnTB.Lines
+            En.Items.Add(Line)
         Next
 
         Dim KuTB As New TextBox : KuTB.Text = My.Resources.Kurdish
-        For Each num In KuTB.Lines
-            Ku.Items.Add(num)
+        For Each Line In KuTB.Lines
+            Ku.Items.Add(Line)
         Next
 
         Dim ArTB As New TextBox : ArTB.Text = My.Resources.Arabic
-        For Each num In ArTB.Lines
-            Ar.Items.Add(num)
+        For Each Line In ArTB.Lines
+            Ar.Items.Add(Line)
         Next
 
         Dim DefineTB As New TextBox : DefineTB.Text = My.Resources.Define
-        For Each num In DefineTB.Lines
-            Define.Items.Add(num)
+        For Each Line In DefineTB.Lines
+            Define.Items.Add(Line)
         Next
 
         DT.Columns.Add("English", Type.GetType("System.String"))
@@ -43,19 +43,19 @@ Public Class Database
 
     Public Sub Search(ByVal Word As String)
         ' Any other Language leaves the previous filter in place and searches column 0.
-        Dim lop As Integer
+        Dim ColumnIndex As Integer
         ' Doubling single quotes keeps the word inside the quoted filter literal; brackets and
         ' wildcards are put in brackets so that Like takes them as plain characters.
         Dim FilterWord As String = Replace(Text.RegularExpressions.Regex.Replace(Word, "[\[\]*%]", "[$0]"), "'", "''")
         If My.Settings.Language = "En" Then
             DT.DefaultView.RowFilter = "English Like '%" & FilterWord & "%'"
-            lop = 0
+            ColumnIndex = 0
         ElseIf My.Settings.Language = "Ku" Then
             DT.DefaultView.RowFilter = "Kurdish Like '%" & FilterWord & "%'"
-            lop = 1
+            ColumnIndex = 1
         ElseIf My.Settings.Language = "Ar" Then
             DT.DefaultView.RowFilter = "Arabic Like '%" & FilterWord & "%'"
-            lop = 2
+            ColumnIndex = 2
         End If
 
         ' Filled in grid order, so a list position equals a grid row index.
@@ -63,17 +63,17 @@ Public Class Database
         With Home.DGV
             ' Stops one short of RowCount, leaving the grid's last row out.
             For i = 0 To .RowCount - 2
-                SLB.Items.Add(.Item(lop, i).Value)
+                SLB.Items.Add(.Item(ColumnIndex, i).Value)
             Next
         End With
 
         Try
             If SLB.FindStringExact(Word) > -1 Then
                 Home.DGV.FirstDisplayedScrollingRowIndex = SLB.FindStringExact(Word)
-                Home.DGV.Item(lop, SLB.FindStringExact(Word)).Selected = True
+                Home.DGV.Item(ColumnIndex, SLB.FindStringExact(Word)).Selected = True
             ElseIf SLB.FindStringExact(Word) = -1 Then
                 Home.DGV.FirstDisplayedScrollingRowIndex = SLB.FindString(Word)
-                Home.DGV.Item(lop, SLB.FindString(Word)).Selected = True
+                Home.DGV.Item(ColumnIndex, SLB.FindString(Word)).Selected = True
             End If
         Catch ex As Exception
 

@@ -5,8 +5,8 @@ Public Class FavouriteList
             FavouriteListTB.Text = CStr(Key.GetValue("FavouriteList"))
         End Using
         Dim lines = FavouriteListTB.Text.Split("|"c)
-        For Each num In lines
-            Home.FL.Items.Add(num)
+        For Each Line In lines
+            Home.FL.Items.Add(Line)
         Next
         ' Saved text ends with "|", so the last split item is always empty: "cat|dog|" gives cat,
         ' dog, "".
@@ -24,8 +24,8 @@ Public Class FavouriteList
         End Using
     End Sub
 
-    Public Sub AddtoFavouriteList(ByVal TB As String)
-        Home.FL.Items.Add(TB)
+    Public Sub AddtoFavouriteList(ByVal Word As String)
+        Home.FL.Items.Add(Word)
         SaveFavouriteList()
     End Sub
 
